@@ -41,11 +41,11 @@ Partial Public Class Form1
         ' Old test files are removed first: WriteAllText below appends, and CopyFile without
         ' overwrite throws if the target already exists.
         If ck = True Then
-            My.Computer.FileSystem.DeleteFile(CurDir() & "\test\" & file_tname.Text & ".txt", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
+            My.Computer.FileSystem.DeleteFile(CurDir() & "\test\" & file_tname.Text & ".txt", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin, Microsoft.VisualBasic.FileIO.UICancelOption.ThrowException)
         End If
 
         If ck2 = True Then
-            My.Computer.FileSystem.DeleteFile(CurDir() & "\test\" & file_tname.Text & ".swf", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
+            My.Computer.FileSystem.DeleteFile(CurDir() & "\test\" & file_tname.Text & ".swf", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin, Microsoft.VisualBasic.FileIO.UICancelOption.ThrowException)
         End If
 
         ' Colours are typed without the prefix, which is added here, so back_color "FF0000"
@@ -76,7 +76,7 @@ Partial Public Class Form1
                         "&s5=" & T5size.Text & _
                         "&bg=&frameto=_level0.interfaceholder.frameonclick"
         My.Computer.FileSystem.WriteAllText(CurDir() & "\test\" & file_tname.Text & ".txt", code_txt.Text, True)
-        My.Computer.FileSystem.CopyFile(CurDir() & "./effect lib/" & file_tname.Text & ".swf", CurDir() & "\test\" & file_tname.Text & ".swf")
+        My.Computer.FileSystem.CopyFile(CurDir() & "\effect lib\" & file_tname.Text & ".swf", CurDir() & "\test\" & file_tname.Text & ".swf")
 
         Dim iscount_plyed As Boolean = fxprev.Playing
 

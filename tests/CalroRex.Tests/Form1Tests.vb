@@ -91,4 +91,42 @@ Public Class Form1Tests
         Assert.Empty(Directory.GetFiles(folder))
         Assert.Equal("", _form.my_sav_path.Text)
     End Sub
+
+    Private Function TestFile(ByVal name As String) As String
+        Return Path.Combine(_dir, "test", name)
+    End Function
+
+    <Fact>
+    Public Sub CompileAndSeeWritesTypedValuesAndPreviewsTheCopy()
+        _form.ArrowsToolStripMenuItem.PerformClick()
+        _form.Text1.Text = "Hello"
+        _form.back_color.Text = "FF0000"
+        _form.compilensee.PerformClick()
+        Dim parameters = File.ReadAllText(TestFile("arrows.txt"))
+        Assert.Contains("&line1=Hello&", parameters)
+        Assert.Contains("&colorbackground=0xFF0000&", parameters)
+        Assert.Equal(File.ReadAllBytes(Template("arrows")), File.ReadAllBytes(TestFile("arrows.swf")))
+        Assert.Equal(_dir & "\test\arrows.swf", _form.fxprev.Movie)
+    End Sub
+
+    <Fact>
+    Public Sub CompileAndSeeTwiceKeepsOnlyTheNewerParameters()
+        _form.ArrowsToolStripMenuItem.PerformClick()
+        _form.compilensee.PerformClick()
+        _form.Text1.Text = "Newer"
+        _form.compilensee.PerformClick()
+        Dim parameters = File.ReadAllText(TestFile("arrows.txt"))
+        Assert.Equal(_form.code_txt.Text, parameters)
+        Assert.Contains("&line1=Newer&", parameters)
+        Assert.True(File.Exists(TestFile("arrows.swf")))
+    End Sub
+
+    <Fact>
+    Public Sub CompileAndSeeLeavesAStoppedPreviewAlone()
+        _form.fxprev.Playing = False
+        _form.compilensee.PerformClick()
+        Assert.True(File.Exists(TestFile("valentinesday.txt")))
+        Assert.True(File.Exists(TestFile("valentinesday.swf")))
+        Assert.Equal(Template("valentinesday"), _form.fxprev.Movie)
+    End Sub
 End Class
