@@ -1,7 +1,7 @@
 Public Class about
 
     Private Sub ok_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ok_btn.Click
-        ' Hiding instead of closing keeps this form undisposed for reuse.
-        Hide()
+        ' Setting DialogResult ends ShowDialog and hides this form without disposing it, for reuse.
+        DialogResult = System.Windows.Forms.DialogResult.OK
     End Sub
 End Class

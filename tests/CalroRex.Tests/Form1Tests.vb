@@ -129,4 +129,26 @@ Public Class Form1Tests
         Assert.True(File.Exists(TestFile("valentinesday.swf")))
         Assert.Equal(Template("valentinesday"), _form.fxprev.Movie)
     End Sub
+
+    <Fact>
+    Public Sub AboutOkReturnsToAnEnabledMainWindowAndOpensAgain()
+        For opened = 1 To 2
+            Dim shown As Form = Nothing
+            Answer(AddressOf _form.AboutToolStripMenuItem.PerformClick,
+                   Sub(dialog)
+                       shown = dialog
+                       Dim ok = DirectCast(dialog, CalroRex.about).ok_btn
+                       GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(ok, {EventArgs.Empty})
+                   End Sub)
+            Assert.IsType(Of CalroRex.about)(shown)
+            Assert.False(shown.Visible)
+            Assert.True(_form.Enabled)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub ExitClosesTheMainWindow()
+        _form.ExitToolStripMenuItem.PerformClick()
+        Assert.True(_form.IsDisposed)
+    End Sub
 End Class
