@@ -8,7 +8,6 @@ Namespace AxShockwaveFlashObjects
         Implements System.ComponentModel.ISupportInitialize
 
         Private _movie As String
-        Private _playing As Boolean
 
         Public Sub New()
             BackColor = System.Drawing.Color.White
@@ -20,20 +19,13 @@ Namespace AxShockwaveFlashObjects
             End Get
             Set(ByVal value As String)
                 _movie = value
-                _playing = True
+                Playing = True
                 Text = value
                 Invalidate()
             End Set
         End Property
 
         Public Property Playing() As Boolean
-            Get
-                Return _playing
-            End Get
-            Set(ByVal value As Boolean)
-                _playing = value
-            End Set
-        End Property
 
         Public Property OcxState() As System.Windows.Forms.AxHost.State
 
