@@ -80,13 +80,13 @@ Partial Public Class Form1
 
         Dim iscount_plyed As Boolean = fxprev.Playing
 
-        ' When the preview is not playing, it is left untouched.
+        ' A stopped preview loads the new test copy straight away.
         If iscount_plyed = True Then
             ' Loading blank.swf first turns the next assignment into a real change of Movie, so
             ' the new test copy is loaded.
             fxprev.Movie = CurDir() & "\test\blank.swf"
-            fxprev.Movie = CurDir() & "\test\" & file_tname.Text & ".swf"
         End If
+        fxprev.Movie = CurDir() & "\test\" & file_tname.Text & ".swf"
 
     End Sub
 
@@ -130,11 +130,10 @@ Partial Public Class Form1
         If open_sav_folder.ShowDialog() <> DialogResult.OK Then Exit Sub
         my_sav_path.Text = open_sav_folder.SelectedPath
 
-        ' The .txt is appended to, so saving again into the same folder stacks a second parameter
-        ' string. CopyFile without overwrite throws if the .swf is already there.
-        My.Computer.FileSystem.WriteAllText(my_sav_path.Text & "\" & file_tname.Text & ".txt", code_txt.Text, True)
+        ' Saving again into the same folder replaces the .txt and the .swf that are already there.
+        My.Computer.FileSystem.WriteAllText(my_sav_path.Text & "\" & file_tname.Text & ".txt", code_txt.Text, False)
         ' The template is copied from effect lib rather than from the test folder.
-        My.Computer.FileSystem.CopyFile(CurDir() & "\effect lib\" & file_tname.Text & ".swf", my_sav_path.Text & "\" & file_tname.Text & ".swf")
+        My.Computer.FileSystem.CopyFile(CurDir() & "\effect lib\" & file_tname.Text & ".swf", my_sav_path.Text & "\" & file_tname.Text & ".swf", True)
     End Sub
 
     Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click

@@ -78,9 +78,12 @@ Public Class Form1Tests
         Dim folder = Directory.CreateDirectory(Path.Combine(_dir, "saved")).FullName
         _form.BangToolStripMenuItem.PerformClick()
         _form.open_sav_folder.SelectedPath = folder
-        Answer(AddressOf _form.save_btn.PerformClick, Sub(dialog) FindButton(dialog, "OK").PerformClick())
-        Assert.Equal(_form.code_txt.Text, File.ReadAllText(Path.Combine(folder, "bang.txt")))
-        Assert.Equal(File.ReadAllBytes(Template("bang")), File.ReadAllBytes(Path.Combine(folder, "bang.swf")))
+        For saved = 1 To 2
+            _form.code_txt.Text = "&line1=Save" & saved
+            Answer(AddressOf _form.save_btn.PerformClick, Sub(dialog) FindButton(dialog, "OK").PerformClick())
+            Assert.Equal("&line1=Save" & saved, File.ReadAllText(Path.Combine(folder, "bang.txt")))
+            Assert.Equal(File.ReadAllBytes(Template("bang")), File.ReadAllBytes(Path.Combine(folder, "bang.swf")))
+        Next
     End Sub
 
     <Fact>
@@ -122,12 +125,11 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub CompileAndSeeLeavesAStoppedPreviewAlone()
+    Public Sub CompileAndSeeReloadsAStoppedPreviewFromTheCopy()
         _form.fxprev.Playing = False
         _form.compilensee.PerformClick()
         Assert.True(File.Exists(TestFile("valentinesday.txt")))
-        Assert.True(File.Exists(TestFile("valentinesday.swf")))
-        Assert.Equal(Template("valentinesday"), _form.fxprev.Movie)
+        Assert.Equal(_dir & "\test\valentinesday.swf", _form.fxprev.Movie)
     End Sub
 
     <Fact>
