@@ -34,7 +34,7 @@ Partial Public Class Form1
         fxprev.Movie = CurDir() & "\effect lib\blinds.swf"
         file_tname.Text = "blinds"
     End Sub
-    Private Sub BlurToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BlurToolStripMenuItem1.Click
+    Private Sub BlurToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BlurToolStripMenuItem.Click
         fxprev.Movie = CurDir() & "\effect lib\blur.swf"
         file_tname.Text = "blur"
     End Sub
@@ -42,11 +42,7 @@ Partial Public Class Form1
         fxprev.Movie = CurDir() & "\effect lib\boxes.swf"
         file_tname.Text = "boxes"
     End Sub
-    ''' <summary>
-    ''' The control is spelled Bulit, but the file and the name are "bullit". The strings must
-    ''' follow the file in effect lib, not the control name.
-    ''' </summary>
-    Private Sub BulitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BulitToolStripMenuItem.Click
+    Private Sub BullitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BullitToolStripMenuItem.Click
         fxprev.Movie = CurDir() & "\effect lib\bullit.swf"
         file_tname.Text = "bullit"
     End Sub
@@ -58,11 +54,7 @@ Partial Public Class Form1
         fxprev.Movie = CurDir() & "\effect lib\calling.swf"
         file_tname.Text = "calling"
     End Sub
-    ''' <summary>
-    ''' The Chrism item maps to "christmas". Only the two strings must match the file, so the
-    ''' control name can stay as it is.
-    ''' </summary>
-    Private Sub ChrismToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChrismToolStripMenuItem.Click
+    Private Sub ChristmasToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChristmasToolStripMenuItem.Click
         fxprev.Movie = CurDir() & "\effect lib\christmas.swf"
         file_tname.Text = "christmas"
     End Sub
@@ -79,9 +71,7 @@ Partial Public Class Form1
         fxprev.Movie = CurDir() & "\effect lib\cybersnow.swf"
         file_tname.Text = "cybersnow"
     End Sub
-    Private Sub CyberToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CyberToolStripMenuItem.Click
-        ' The Cyber item loads cybertalk.swf, not a file named after the control. Cybersnow and
-        ' Cybertrick have their own handlers.
+    Private Sub CybertalkToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CybertalkToolStripMenuItem.Click
         fxprev.Movie = CurDir() & "\effect lib\cybertalk.swf"
         file_tname.Text = "cybertalk"
     End Sub
@@ -105,10 +95,7 @@ Partial Public Class Form1
         fxprev.Movie = CurDir() & "\effect lib\elevator.swf"
         file_tname.Text = "elevator"
     End Sub
-    ''' <summary>
-    ''' The Explotion item maps to the file "explosion". The control name plays no part in the path.
-    ''' </summary>
-    Private Sub ExplotionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExplotionToolStripMenuItem.Click
+    Private Sub ExplosionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExplosionToolStripMenuItem.Click
         fxprev.Movie = CurDir() & "\effect lib\explosion.swf"
         file_tname.Text = "explosion"
     End Sub
@@ -144,11 +131,7 @@ Partial Public Class Form1
         fxprev.Movie = CurDir() & "\effect lib\globe.swf"
         file_tname.Text = "globe"
     End Sub
-    ''' <summary>
-    ''' The Holloween item loads halloween.swf and sets "halloween". Both strings are spelled the
-    ''' same as the file, not as the control.
-    ''' </summary>
-    Private Sub HolloweenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HolloweenToolStripMenuItem.Click
+    Private Sub HalloweenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HalloweenToolStripMenuItem.Click
         fxprev.Movie = CurDir() & "\effect lib\halloween.swf"
         file_tname.Text = "halloween"
     End Sub
@@ -160,11 +143,7 @@ Partial Public Class Form1
         fxprev.Movie = CurDir() & "\effect lib\party.swf"
         file_tname.Text = "party"
     End Sub
-    ''' <summary>
-    ''' The Photostate item maps to the file "photocopy". The menu name and the effect name differ
-    ''' here, so search by the string, not the control, when tracing a file.
-    ''' </summary>
-    Private Sub PhotostateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PhotostateToolStripMenuItem.Click
+    Private Sub PhotocopyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PhotocopyToolStripMenuItem.Click
         fxprev.Movie = CurDir() & "\effect lib\photocopy.swf"
         file_tname.Text = "photocopy"
     End Sub
@@ -172,11 +151,7 @@ Partial Public Class Form1
         fxprev.Movie = CurDir() & "\effect lib\ping.swf"
         file_tname.Text = "ping"
     End Sub
-    ''' <summary>
-    ''' This item loads powerzoom.swf. The control name gives no hint of the effect, so the strings
-    ''' are the only link to the file.
-    ''' </summary>
-    Private Sub PToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PToolStripMenuItem1.Click
+    Private Sub PowerzoomToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PowerzoomToolStripMenuItem.Click
         fxprev.Movie = CurDir() & "\effect lib\powerzoom.swf"
         file_tname.Text = "powerzoom"
     End Sub
@@ -217,9 +192,7 @@ Partial Public Class Form1
         fxprev.Movie = CurDir() & "\effect lib\spooky.swf"
         file_tname.Text = "spooky"
     End Sub
-    Private Sub TechnoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TechnoToolStripMenuItem.Click
-        ' The Techno item loads technoballs.swf, while Technoburst is a separate item with its own
-        ' file.
+    Private Sub TechnoballsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TechnoballsToolStripMenuItem.Click
         fxprev.Movie = CurDir() & "\effect lib\technoballs.swf"
         file_tname.Text = "technoballs"
     End Sub

@@ -83,16 +83,16 @@ Partial Public Class Form1
     Friend WithEvents Label28 As System.Windows.Forms.Label
     Friend WithEvents jumpsto As System.Windows.Forms.TextBox
     Friend WithEvents EffectsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents BlurToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ArrowsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AutumnToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BangToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BeetlesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BlindsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents BlurToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BlurToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BoxesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents BulitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BullitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ButterfliesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CallingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -106,17 +106,17 @@ Partial Public Class Form1
     Friend WithEvents RToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ChrismToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ChristmasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ConnectionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CrossToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CybersnowToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CyberToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CybertalkToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CybertrickToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DotsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DoublewaveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EasterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ElevatorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ExplotionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExplosionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FenceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FireToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FlareToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -125,12 +125,12 @@ Partial Public Class Form1
     Friend WithEvents ForwardToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FutureToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GlobeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents HolloweenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HalloweenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MatrixToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PartyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PhotostateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PhotocopyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PowerzoomToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RadioToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ReflectionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ShamrockToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -140,7 +140,7 @@ Partial Public Class Form1
     Friend WithEvents SpeedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SpinnerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SpookyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents TechnoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TechnoballsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TechnoburstToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TelephoneToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TravelToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

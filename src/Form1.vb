@@ -74,24 +74,24 @@ Partial Public Class Form1
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.EffectsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.BlurToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.AToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ArrowsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.AutumnToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.BToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.BangToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.BeetlesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.BlindsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.BlurToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.BlurToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.BoxesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.BulitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.BullitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ButterfliesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.CToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.CallingToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.ChrismToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ChristmasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ConnectionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.CrossToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.CybersnowToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.CyberToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.CybertalkToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.CybertrickToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.DToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.DotsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -99,7 +99,7 @@ Partial Public Class Form1
         Me.EToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.EasterToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ElevatorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.ExplotionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ExplosionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.FToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.FenceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.FireToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -111,14 +111,14 @@ Partial Public Class Form1
         Me.GToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.GlobeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.HToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.HolloweenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.HalloweenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.MToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.MatrixToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.PToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.PartyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.PhotostateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.PhotocopyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.PingToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.PToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.PowerzoomToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.RToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.RadioToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ReflectionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -131,7 +131,7 @@ Partial Public Class Form1
         Me.SpinnerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SpookyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.TToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.TechnoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.TechnoballsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.TechnoburstToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.TelephoneToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.TravelToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -784,17 +784,17 @@ Partial Public Class Form1
         '
         'EffectsToolStripMenuItem
         '
-        Me.EffectsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BlurToolStripMenuItem, Me.BToolStripMenuItem, Me.CToolStripMenuItem, Me.DToolStripMenuItem, Me.EToolStripMenuItem, Me.FToolStripMenuItem, Me.GToolStripMenuItem, Me.HToolStripMenuItem, Me.MToolStripMenuItem, Me.PToolStripMenuItem, Me.RToolStripMenuItem, Me.SToolStripMenuItem, Me.TToolStripMenuItem, Me.UToolStripMenuItem, Me.VToolStripMenuItem, Me.WToolStripMenuItem, Me.ZToolStripMenuItem})
+        Me.EffectsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AToolStripMenuItem, Me.BToolStripMenuItem, Me.CToolStripMenuItem, Me.DToolStripMenuItem, Me.EToolStripMenuItem, Me.FToolStripMenuItem, Me.GToolStripMenuItem, Me.HToolStripMenuItem, Me.MToolStripMenuItem, Me.PToolStripMenuItem, Me.RToolStripMenuItem, Me.SToolStripMenuItem, Me.TToolStripMenuItem, Me.UToolStripMenuItem, Me.VToolStripMenuItem, Me.WToolStripMenuItem, Me.ZToolStripMenuItem})
         Me.EffectsToolStripMenuItem.Name = "EffectsToolStripMenuItem"
         Me.EffectsToolStripMenuItem.Size = New System.Drawing.Size(53, 20)
         Me.EffectsToolStripMenuItem.Text = "Effects"
         '
-        'BlurToolStripMenuItem
+        'AToolStripMenuItem
         '
-        Me.BlurToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ArrowsToolStripMenuItem, Me.AutumnToolStripMenuItem})
-        Me.BlurToolStripMenuItem.Name = "BlurToolStripMenuItem"
-        Me.BlurToolStripMenuItem.Size = New System.Drawing.Size(95, 22)
-        Me.BlurToolStripMenuItem.Text = "A"
+        Me.AToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ArrowsToolStripMenuItem, Me.AutumnToolStripMenuItem})
+        Me.AToolStripMenuItem.Name = "AToolStripMenuItem"
+        Me.AToolStripMenuItem.Size = New System.Drawing.Size(95, 22)
+        Me.AToolStripMenuItem.Text = "A"
         '
         'ArrowsToolStripMenuItem
         '
@@ -810,7 +810,7 @@ Partial Public Class Form1
         '
         'BToolStripMenuItem
         '
-        Me.BToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BangToolStripMenuItem, Me.BeetlesToolStripMenuItem, Me.BlindsToolStripMenuItem, Me.BlurToolStripMenuItem1, Me.BoxesToolStripMenuItem, Me.BulitToolStripMenuItem, Me.ButterfliesToolStripMenuItem})
+        Me.BToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BangToolStripMenuItem, Me.BeetlesToolStripMenuItem, Me.BlindsToolStripMenuItem, Me.BlurToolStripMenuItem, Me.BoxesToolStripMenuItem, Me.BullitToolStripMenuItem, Me.ButterfliesToolStripMenuItem})
         Me.BToolStripMenuItem.Name = "BToolStripMenuItem"
         Me.BToolStripMenuItem.Size = New System.Drawing.Size(95, 22)
         Me.BToolStripMenuItem.Text = "B"
@@ -833,11 +833,11 @@ Partial Public Class Form1
         Me.BlindsToolStripMenuItem.Size = New System.Drawing.Size(134, 22)
         Me.BlindsToolStripMenuItem.Text = "Blinds"
         '
-        'BlurToolStripMenuItem1
+        'BlurToolStripMenuItem
         '
-        Me.BlurToolStripMenuItem1.Name = "BlurToolStripMenuItem1"
-        Me.BlurToolStripMenuItem1.Size = New System.Drawing.Size(134, 22)
-        Me.BlurToolStripMenuItem1.Text = "Blur"
+        Me.BlurToolStripMenuItem.Name = "BlurToolStripMenuItem"
+        Me.BlurToolStripMenuItem.Size = New System.Drawing.Size(134, 22)
+        Me.BlurToolStripMenuItem.Text = "Blur"
         '
         'BoxesToolStripMenuItem
         '
@@ -845,11 +845,11 @@ Partial Public Class Form1
         Me.BoxesToolStripMenuItem.Size = New System.Drawing.Size(134, 22)
         Me.BoxesToolStripMenuItem.Text = "Boxes"
         '
-        'BulitToolStripMenuItem
+        'BullitToolStripMenuItem
         '
-        Me.BulitToolStripMenuItem.Name = "BulitToolStripMenuItem"
-        Me.BulitToolStripMenuItem.Size = New System.Drawing.Size(134, 22)
-        Me.BulitToolStripMenuItem.Text = "Bullit"
+        Me.BullitToolStripMenuItem.Name = "BullitToolStripMenuItem"
+        Me.BullitToolStripMenuItem.Size = New System.Drawing.Size(134, 22)
+        Me.BullitToolStripMenuItem.Text = "Bullit"
         '
         'ButterfliesToolStripMenuItem
         '
@@ -859,7 +859,7 @@ Partial Public Class Form1
         '
         'CToolStripMenuItem
         '
-        Me.CToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CallingToolStripMenuItem, Me.ChrismToolStripMenuItem, Me.ConnectionToolStripMenuItem, Me.CrossToolStripMenuItem, Me.CybersnowToolStripMenuItem, Me.CyberToolStripMenuItem, Me.CybertrickToolStripMenuItem})
+        Me.CToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CallingToolStripMenuItem, Me.ChristmasToolStripMenuItem, Me.ConnectionToolStripMenuItem, Me.CrossToolStripMenuItem, Me.CybersnowToolStripMenuItem, Me.CybertalkToolStripMenuItem, Me.CybertrickToolStripMenuItem})
         Me.CToolStripMenuItem.Name = "CToolStripMenuItem"
         Me.CToolStripMenuItem.Size = New System.Drawing.Size(95, 22)
         Me.CToolStripMenuItem.Text = "C"
@@ -870,11 +870,11 @@ Partial Public Class Form1
         Me.CallingToolStripMenuItem.Size = New System.Drawing.Size(139, 22)
         Me.CallingToolStripMenuItem.Text = "Calling"
         '
-        'ChrismToolStripMenuItem
+        'ChristmasToolStripMenuItem
         '
-        Me.ChrismToolStripMenuItem.Name = "ChrismToolStripMenuItem"
-        Me.ChrismToolStripMenuItem.Size = New System.Drawing.Size(139, 22)
-        Me.ChrismToolStripMenuItem.Text = "Christmas"
+        Me.ChristmasToolStripMenuItem.Name = "ChristmasToolStripMenuItem"
+        Me.ChristmasToolStripMenuItem.Size = New System.Drawing.Size(139, 22)
+        Me.ChristmasToolStripMenuItem.Text = "Christmas"
         '
         'ConnectionToolStripMenuItem
         '
@@ -894,11 +894,11 @@ Partial Public Class Form1
         Me.CybersnowToolStripMenuItem.Size = New System.Drawing.Size(139, 22)
         Me.CybersnowToolStripMenuItem.Text = "Cybersnow"
         '
-        'CyberToolStripMenuItem
+        'CybertalkToolStripMenuItem
         '
-        Me.CyberToolStripMenuItem.Name = "CyberToolStripMenuItem"
-        Me.CyberToolStripMenuItem.Size = New System.Drawing.Size(139, 22)
-        Me.CyberToolStripMenuItem.Text = "Cybertalk"
+        Me.CybertalkToolStripMenuItem.Name = "CybertalkToolStripMenuItem"
+        Me.CybertalkToolStripMenuItem.Size = New System.Drawing.Size(139, 22)
+        Me.CybertalkToolStripMenuItem.Text = "Cybertalk"
         '
         'CybertrickToolStripMenuItem
         '
@@ -927,7 +927,7 @@ Partial Public Class Form1
         '
         'EToolStripMenuItem
         '
-        Me.EToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EasterToolStripMenuItem, Me.ElevatorToolStripMenuItem, Me.ExplotionToolStripMenuItem})
+        Me.EToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EasterToolStripMenuItem, Me.ElevatorToolStripMenuItem, Me.ExplosionToolStripMenuItem})
         Me.EToolStripMenuItem.Name = "EToolStripMenuItem"
         Me.EToolStripMenuItem.Size = New System.Drawing.Size(95, 22)
         Me.EToolStripMenuItem.Text = "E"
@@ -944,11 +944,11 @@ Partial Public Class Form1
         Me.ElevatorToolStripMenuItem.Size = New System.Drawing.Size(130, 22)
         Me.ElevatorToolStripMenuItem.Text = "Elevator"
         '
-        'ExplotionToolStripMenuItem
+        'ExplosionToolStripMenuItem
         '
-        Me.ExplotionToolStripMenuItem.Name = "ExplotionToolStripMenuItem"
-        Me.ExplotionToolStripMenuItem.Size = New System.Drawing.Size(130, 22)
-        Me.ExplotionToolStripMenuItem.Text = "Explosion"
+        Me.ExplosionToolStripMenuItem.Name = "ExplosionToolStripMenuItem"
+        Me.ExplosionToolStripMenuItem.Size = New System.Drawing.Size(130, 22)
+        Me.ExplosionToolStripMenuItem.Text = "Explosion"
         '
         'FToolStripMenuItem
         '
@@ -1014,16 +1014,16 @@ Partial Public Class Form1
         '
         'HToolStripMenuItem
         '
-        Me.HToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HolloweenToolStripMenuItem})
+        Me.HToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HalloweenToolStripMenuItem})
         Me.HToolStripMenuItem.Name = "HToolStripMenuItem"
         Me.HToolStripMenuItem.Size = New System.Drawing.Size(95, 22)
         Me.HToolStripMenuItem.Text = "H"
         '
-        'HolloweenToolStripMenuItem
+        'HalloweenToolStripMenuItem
         '
-        Me.HolloweenToolStripMenuItem.Name = "HolloweenToolStripMenuItem"
-        Me.HolloweenToolStripMenuItem.Size = New System.Drawing.Size(134, 22)
-        Me.HolloweenToolStripMenuItem.Text = "Halloween"
+        Me.HalloweenToolStripMenuItem.Name = "HalloweenToolStripMenuItem"
+        Me.HalloweenToolStripMenuItem.Size = New System.Drawing.Size(134, 22)
+        Me.HalloweenToolStripMenuItem.Text = "Halloween"
         '
         'MToolStripMenuItem
         '
@@ -1040,7 +1040,7 @@ Partial Public Class Form1
         '
         'PToolStripMenuItem
         '
-        Me.PToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PartyToolStripMenuItem, Me.PhotostateToolStripMenuItem, Me.PingToolStripMenuItem, Me.PToolStripMenuItem1})
+        Me.PToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PartyToolStripMenuItem, Me.PhotocopyToolStripMenuItem, Me.PingToolStripMenuItem, Me.PowerzoomToolStripMenuItem})
         Me.PToolStripMenuItem.Name = "PToolStripMenuItem"
         Me.PToolStripMenuItem.Size = New System.Drawing.Size(95, 22)
         Me.PToolStripMenuItem.Text = "P"
@@ -1051,11 +1051,11 @@ Partial Public Class Form1
         Me.PartyToolStripMenuItem.Size = New System.Drawing.Size(140, 22)
         Me.PartyToolStripMenuItem.Text = "Party"
         '
-        'PhotostateToolStripMenuItem
+        'PhotocopyToolStripMenuItem
         '
-        Me.PhotostateToolStripMenuItem.Name = "PhotostateToolStripMenuItem"
-        Me.PhotostateToolStripMenuItem.Size = New System.Drawing.Size(140, 22)
-        Me.PhotostateToolStripMenuItem.Text = "Photocopy"
+        Me.PhotocopyToolStripMenuItem.Name = "PhotocopyToolStripMenuItem"
+        Me.PhotocopyToolStripMenuItem.Size = New System.Drawing.Size(140, 22)
+        Me.PhotocopyToolStripMenuItem.Text = "Photocopy"
         '
         'PingToolStripMenuItem
         '
@@ -1063,11 +1063,11 @@ Partial Public Class Form1
         Me.PingToolStripMenuItem.Size = New System.Drawing.Size(140, 22)
         Me.PingToolStripMenuItem.Text = "Ping"
         '
-        'PToolStripMenuItem1
+        'PowerzoomToolStripMenuItem
         '
-        Me.PToolStripMenuItem1.Name = "PToolStripMenuItem1"
-        Me.PToolStripMenuItem1.Size = New System.Drawing.Size(140, 22)
-        Me.PToolStripMenuItem1.Text = "Powerzoom"
+        Me.PowerzoomToolStripMenuItem.Name = "PowerzoomToolStripMenuItem"
+        Me.PowerzoomToolStripMenuItem.Size = New System.Drawing.Size(140, 22)
+        Me.PowerzoomToolStripMenuItem.Text = "Powerzoom"
         '
         'RToolStripMenuItem
         '
@@ -1139,16 +1139,16 @@ Partial Public Class Form1
         '
         'TToolStripMenuItem
         '
-        Me.TToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TechnoToolStripMenuItem, Me.TechnoburstToolStripMenuItem, Me.TelephoneToolStripMenuItem, Me.TravelToolStripMenuItem, Me.TriplecharToolStripMenuItem, Me.TriplezoomToolStripMenuItem, Me.TurnToolStripMenuItem})
+        Me.TToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TechnoballsToolStripMenuItem, Me.TechnoburstToolStripMenuItem, Me.TelephoneToolStripMenuItem, Me.TravelToolStripMenuItem, Me.TriplecharToolStripMenuItem, Me.TriplezoomToolStripMenuItem, Me.TurnToolStripMenuItem})
         Me.TToolStripMenuItem.Name = "TToolStripMenuItem"
         Me.TToolStripMenuItem.Size = New System.Drawing.Size(95, 22)
         Me.TToolStripMenuItem.Text = "T"
         '
-        'TechnoToolStripMenuItem
+        'TechnoballsToolStripMenuItem
         '
-        Me.TechnoToolStripMenuItem.Name = "TechnoToolStripMenuItem"
-        Me.TechnoToolStripMenuItem.Size = New System.Drawing.Size(145, 22)
-        Me.TechnoToolStripMenuItem.Text = "Technoballs"
+        Me.TechnoballsToolStripMenuItem.Name = "TechnoballsToolStripMenuItem"
+        Me.TechnoballsToolStripMenuItem.Size = New System.Drawing.Size(145, 22)
+        Me.TechnoballsToolStripMenuItem.Text = "Technoballs"
         '
         'TechnoburstToolStripMenuItem
         '

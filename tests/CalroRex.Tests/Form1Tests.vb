@@ -67,7 +67,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub PickingAnEffectLoadsItsTemplate()
-        _form.BulitToolStripMenuItem.PerformClick()
+        _form.BullitToolStripMenuItem.PerformClick()
         Assert.Equal(Template("bullit"), _form.fxprev.Movie)
         Assert.True(File.Exists(_form.fxprev.Movie))
         Assert.Equal("bullit", _form.file_tname.Text)
