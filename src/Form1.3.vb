@@ -35,16 +35,13 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub compilensee_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles compilensee.Click
 
-        Dim ck As Boolean = My.Computer.FileSystem.FileExists(CurDir() & "\test\" & file_tname.Text & ".txt")
-        Dim ck2 As Boolean = My.Computer.FileSystem.FileExists(CurDir() & "\test\" & file_tname.Text & ".swf")
-
         ' Old test files are removed first: WriteAllText below appends, and CopyFile without
         ' overwrite throws if the target already exists.
-        If ck = True Then
+        If My.Computer.FileSystem.FileExists(CurDir() & "\test\" & file_tname.Text & ".txt") Then
             My.Computer.FileSystem.DeleteFile(CurDir() & "\test\" & file_tname.Text & ".txt", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin, Microsoft.VisualBasic.FileIO.UICancelOption.ThrowException)
         End If
 
-        If ck2 = True Then
+        If My.Computer.FileSystem.FileExists(CurDir() & "\test\" & file_tname.Text & ".swf") Then
             My.Computer.FileSystem.DeleteFile(CurDir() & "\test\" & file_tname.Text & ".swf", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin, Microsoft.VisualBasic.FileIO.UICancelOption.ThrowException)
         End If
 
@@ -78,10 +75,8 @@ Partial Public Class Form1
         My.Computer.FileSystem.WriteAllText(CurDir() & "\test\" & file_tname.Text & ".txt", code_txt.Text, True)
         My.Computer.FileSystem.CopyFile(CurDir() & "\effect lib\" & file_tname.Text & ".swf", CurDir() & "\test\" & file_tname.Text & ".swf")
 
-        Dim iscount_plyed As Boolean = fxprev.Playing
-
         ' A stopped preview loads the new test copy straight away.
-        If iscount_plyed = True Then
+        If fxprev.Playing Then
             ' Loading blank.swf first turns the next assignment into a real change of Movie, so
             ' the new test copy is loaded.
             fxprev.Movie = CurDir() & "\test\blank.swf"
