@@ -216,11 +216,7 @@ Partial Public Class Form1
         fxprev.Movie = CurDir() & "\effect lib\triplezoom.swf"
         file_tname.Text = "triplezoom"
     End Sub
-    ''' <summary>
-    ''' This is the last handler in the region. Menu fields such as U, V, W, Z, Usstars,
-    ''' Valentinesday, Waves, Worldmap and Zipper have no Click handler here, so picking them
-    ''' neither changes the preview nor the name.
-    ''' </summary>
+    ' The effects under U to Z are handled in Form1.Commands.vb.
     Private Sub TurnToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TurnToolStripMenuItem.Click
         fxprev.Movie = CurDir() & "\effect lib\turn.swf"
         file_tname.Text = "turn"
